@@ -141,6 +141,7 @@ Public Class Form2
     End Sub
 
     Private Sub LinkLabel1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LinkLabel1.Click
+        Form5.Show()
         Form5.WebBrowser1.Show()
         ' The link is hidden once the browser is shown, so it can be used only once.
         LinkLabel1.Hide()
