@@ -14,19 +14,23 @@ Public Class Form2Tests
         Return form
     End Function
 
+    ' Closes the message box that is open and returns its text, or Nothing where none is open.
+    Private Shared Function CloseMessage() As String
+        For Each box As Form In Application.OpenForms
+            If box.Modal Then
+                Dim message As String = box.GetType().GetProperty("UIAMessage", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(box)
+                box.Close()
+                Return message
+            End If
+        Next
+        Return Nothing
+    End Function
+
     ' Presses a convert button, closes the message box it opens and returns the box's text.
     Private Shared Function PressConvert(ByVal button As Button) As String
         Dim message As String = Nothing
         Using timer As New Timer With {.Interval = 50}
-            AddHandler timer.Tick, Sub()
-                                       For Each box As Form In Application.OpenForms
-                                           If box.Modal Then
-                                               message = box.GetType().GetProperty("UIAMessage", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(box)
-                                               box.Close()
-                                               Exit For
-                                           End If
-                                       Next
-                                   End Sub
+            AddHandler timer.Tick, Sub() message = If(message, CloseMessage())
             timer.Start()
             button.PerformClick()
         End Using
@@ -82,6 +86,43 @@ Public Class Form2Tests
         form.TextBox2.Text = "2"
         form.Button2.PerformClick()
         Assert.Equal("31.36", form.Label5.Text)
+    End Sub
+
+    ' Runs the program as its start does: the error of an empty rate is shown, the program goes on,
+    ' and 2 dollars still come to 31.36 at the old rate. The press throws out of its own timer's
+    ' tick, as out of a click, and the other timer closes the message box and checks the rate. The
+    ' quit message that the program's end leaves is taken, or the next message box would end at once.
+    <Fact>
+    Public Sub ProgramShowsTheEmptyRateErrorAndGoesOn()
+        Dim shown As New List(Of String)
+        Dim pounds As String = Nothing
+        Using press As New Timer With {.Interval = 50}, check As New Timer With {.Interval = 50}
+            AddHandler press.Tick, Sub()
+                                       press.Stop()
+                                       Dim form = Application.OpenForms.OfType(Of LE.Form2)().Single()
+                                       form.TextBox1.Text = ""
+                                       check.Start()
+                                       form.Button1.PerformClick()
+                                   End Sub
+            AddHandler check.Tick, Sub()
+                                       Dim message = CloseMessage()
+                                       If message IsNot Nothing Then
+                                           shown.Add(message)
+                                           Return
+                                       End If
+                                       check.Stop()
+                                       Dim form = Application.OpenForms.OfType(Of LE.Form2)().Single()
+                                       form.TextBox2.Text = "2"
+                                       form.Button2.PerformClick()
+                                       pounds = form.Label5.Text
+                                       form.Close()
+                                   End Sub
+            press.Start()
+            Global.LE.My.MyProject.Application.Run(New String() {})
+            Application.DoEvents()
+        End Using
+        Assert.Equal({Assert.Throws(Of InvalidCastException)(Function() CDec("")).Message}, shown)
+        Assert.Equal("31.36", pounds)
     End Sub
 
     <Fact>
