@@ -6,7 +6,7 @@ Public Class Form2
     ''' </summary>
     Dim Dollar As Decimal = 15.68
     Dim Euro As Decimal = 17.18
-    Dim Australian As Decimal = 19.72
+    Dim Sterling As Decimal = 19.72
     Dim saudi As Decimal = 4.11
     Dim gold18 As Decimal = 643
     Dim gold21 As Decimal = 741
@@ -43,16 +43,16 @@ Public Class Form2
     End Sub
 
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
-        Australian = CType(TextBox7.Text, Decimal)
+        Sterling = CType(TextBox7.Text, Decimal)
         MsgBox("تم التحويل")
     End Sub
 
     Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
-        Label17.Text = CDbl(TextBox8.Text) * CDbl(Australian)
+        Label17.Text = CDbl(TextBox8.Text) * CDbl(Sterling)
     End Sub
 
     Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
-        Label20.Text = CDbl(TextBox9.Text) / CDbl(Australian)
+        Label20.Text = CDbl(TextBox9.Text) / CDbl(Sterling)
     End Sub
 
     Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
