@@ -21,12 +21,12 @@ Public Class Form2
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         ' A foreign amount times the rate gives pounds. For example, 2 dollars at 15.68 shows
         ' 31.36.
-        Label5.Text = CDbl(TextBox2.Text) * CDbl(Dollar)
+        Label5.Text = CDbl(TextBox2.Text) * Dollar
     End Sub
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         ' Pounds divided by the rate give the foreign amount. For example, 31.36 at 15.68 shows 2.
         ' The division is done in Double, so a zero rate yields Infinity or NaN, not an exception.
-        Label2.Text = CDbl(TextBox3.Text) / CDbl(Dollar)
+        Label2.Text = CDbl(TextBox3.Text) / Dollar
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
@@ -35,11 +35,11 @@ Public Class Form2
     End Sub
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
-        Label10.Text = CDbl(TextBox5.Text) * CDbl(Euro)
+        Label10.Text = CDbl(TextBox5.Text) * Euro
     End Sub
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
-        Label13.Text = CDbl(TextBox6.Text) / CDbl(Euro)
+        Label13.Text = CDbl(TextBox6.Text) / Euro
     End Sub
 
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
@@ -48,11 +48,11 @@ Public Class Form2
     End Sub
 
     Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
-        Label17.Text = CDbl(TextBox8.Text) * CDbl(Sterling)
+        Label17.Text = CDbl(TextBox8.Text) * Sterling
     End Sub
 
     Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
-        Label20.Text = CDbl(TextBox9.Text) / CDbl(Sterling)
+        Label20.Text = CDbl(TextBox9.Text) / Sterling
     End Sub
 
     Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
@@ -61,11 +61,11 @@ Public Class Form2
     End Sub
 
     Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
-        Label26.Text = CDbl(TextBox11.Text) * CDbl(saudi)
+        Label26.Text = CDbl(TextBox11.Text) * saudi
     End Sub
 
     Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
-        Label28.Text = CDbl(TextBox12.Text) / CDbl(saudi)
+        Label28.Text = CDbl(TextBox12.Text) / saudi
     End Sub
 
     Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
@@ -75,11 +75,11 @@ Public Class Form2
 
     Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
         ' Gold follows the same rule per unit. For example, 3 units of 18 carat at 643 show 1929.
-        Label31.Text = CDbl(TextBox14.Text) * CDbl(gold18)
+        Label31.Text = CDbl(TextBox14.Text) * gold18
     End Sub
 
     Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
-        Label29.Text = CDbl(TextBox15.Text) / CDbl(gold18)
+        Label29.Text = CDbl(TextBox15.Text) / gold18
     End Sub
 
     Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button16.Click
@@ -88,11 +88,11 @@ Public Class Form2
     End Sub
 
     Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button17.Click
-        Label38.Text = CDbl(TextBox17.Text) * CDbl(gold21)
+        Label38.Text = CDbl(TextBox17.Text) * gold21
     End Sub
 
     Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button18.Click
-        Label36.Text = CDbl(TextBox18.Text) / CDbl(gold21)
+        Label36.Text = CDbl(TextBox18.Text) / gold21
     End Sub
 
     Private Sub Button19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button19.Click
@@ -102,11 +102,11 @@ Public Class Form2
     End Sub
 
     Private Sub Button20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button20.Click
-        Label45.Text = CDbl(TextBox20.Text) * CDbl(gold24)
+        Label45.Text = CDbl(TextBox20.Text) * gold24
     End Sub
 
     Private Sub Button21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button21.Click
-        Label43.Text = CDbl(TextBox21.Text) / CDbl(gold24)
+        Label43.Text = CDbl(TextBox21.Text) / gold24
     End Sub
 
     Private Sub Button22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button22.Click
@@ -115,11 +115,11 @@ Public Class Form2
     End Sub
 
     Private Sub Button23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button23.Click
-        Label52.Text = CDbl(TextBox23.Text) * CDbl(goldpound)
+        Label52.Text = CDbl(TextBox23.Text) * goldpound
     End Sub
 
     Private Sub Button24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button24.Click
-        Label50.Text = CDbl(TextBox24.Text) / CDbl(goldpound)
+        Label50.Text = CDbl(TextBox24.Text) / goldpound
     End Sub
 
     Private Sub Button25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button25.Click
